@@ -14,8 +14,6 @@ Public Class Network
 
     Public Overloads ReadOnly Property ComputerName() As String
         Get
-            Dim Result As String = ""
-
             ' Any failure creating or reading the object jumps to the label below, so callers get
             ' an empty string instead of an error.
             On Error GoTo Exception
@@ -29,8 +27,6 @@ Exception:
 
     Public Overloads ReadOnly Property UserName() As String
         Get
-            Dim Result As String = ""
-
             On Error GoTo Exception
 
             Dim objNetwork As Object = CreateObject("WScript.Network")
